@@ -66,7 +66,7 @@ Public Class DxfView
                 ' The three destination points are the upper-left, upper-right and lower-left
                 ' corners, and 3 is their count; GDI+ infers the fourth corner. The source
                 ' rectangle is the whole client area, so the bitmap is drawn 1:1 at 0,0.
-                Gdip.GdipDrawImagePointsRect(.GetHdc().ToInt32(), m_graphics.BitmapHandle.ToInt32(), destination, 3, _
+                Gdip.GdipDrawImagePointsRect(.GetHdc(), m_graphics.BitmapHandle, destination, 3, _
                     ClientRectangle.Left, ClientRectangle.Top, ClientRectangle.Width, ClientRectangle.Height, 2, Nothing, False _
                     , 0, 0)
                 ' Must follow GetHdc in the same paint pass; while the HDC is held, the Graphics
@@ -96,6 +96,11 @@ Public Class DxfView
         m_isEditing = False
 
         m_mouseUpLocation = e.Location
+        ' A left click on an entity selects it
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Dim clicked As DxfEntity = EntityAt(e.Location, Nothing)
+            If clicked IsNot Nothing Then RaiseEvent EntitySelected(Me, New EntityEventArgs(clicked))
+        End If
         ' Make sure it paints once
         Invalidate()
     End Sub
@@ -124,6 +129,28 @@ Public Class DxfView
             Return m_graphics.ViewTransform.ToDC
         End If
         Return Nothing
+    End Function
+
+    ' The entity under a point of the view, the smallest one where several are; modelPoint is
+    ' set to that point in the model.
+    Friend Function EntityAt(location As Point, ByRef modelPoint As Point3D) As DxfEntity
+        Dim toDC As Matrix4D = GetViewTransform()
+        If toDC Is Nothing Then Return Nothing
+        modelPoint = toDC.GetInverse().Transform(New Point3D(location.X, location.Y, 0))
+        Dim found As DxfEntity = Nothing
+        Dim foundArea As Single = Single.MaxValue
+        For Each entity In m_model.ActiveLayout.Entities
+            Dim p1 As Point3D = toDC.Transform(entity.Bounds.Min)
+            Dim p2 As Point3D = toDC.Transform(entity.Bounds.Max)
+            Dim box As RectangleF = RectangleF.FromLTRB(CSng(Math.Min(p1.X, p2.X)), CSng(Math.Min(p1.Y, p2.Y)), _
+                CSng(Math.Max(p1.X, p2.X)), CSng(Math.Max(p1.Y, p2.Y)))
+            box.Inflate(3, 3)
+            If box.Contains(location) AndAlso box.Width * box.Height < foundArea Then
+                found = entity
+                foundArea = box.Width * box.Height
+            End If
+        Next
+        Return found
     End Function
 
     Protected Sub DrawReversibleRectangle(p1 As Point, p2 As Point)
@@ -167,6 +194,19 @@ Public Class DxfView
 
 
     ' public functions
+    ' the drawing that the view shows
+    Public ReadOnly Property Document As DxfModel
+        Get
+            Return m_model
+        End Get
+    End Property
+
+    ' repaints the view at once
+    Public Shadows Sub Update()
+        Invalidate()
+        MyBase.Update()
+    End Sub
+
     ' detaches it self from user and redraws
     Public Sub openFile(filename As String)
         Try
@@ -177,6 +217,9 @@ Public Class DxfView
                 ' The GDI view is sized to the client area at load time; later size changes reach
                 ' it through OnResize.
                 m_graphics = New GDIGraphics3D(ClientRectangle)
+                m_graphics.Model = m_model
+                AddHandler m_model.Updated, Sub(s, a) Invalidate()
+                ZoomExtents(Me, EventArgs.Empty)
                 Invalidate()
             End Using
         Catch ex As DxfError

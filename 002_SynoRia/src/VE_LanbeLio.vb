@@ -75,6 +75,9 @@ Public Class VE_LanbeLio
     Public checkactive As Boolean
     Public winstadb As FormWindowState
     Public minnol As Boolean
+    ' The layers and the tick that the layer dialog stores
+    Public makeLayerList As ListBox.SelectedObjectCollection
+    Public Ischecked As Boolean
     ''' <summary>
     ''' WinForms reads CreateParams only when the window handle is created, so a change here takes
     ''' effect only on first show or after RecreateHandle.

@@ -8,17 +8,17 @@ Public Class selectonlayer
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' SelectedItems is the list box's live selection, not a copy, so later selection changes
         ' show through makeLayerList.
-        MapcadForm.makeLayerList = Me.ListBox1.SelectedItems()
-        MapcadForm.Ischecked = Me.CheckBox1.Checked
+        VE_LanbeLio.makeLayerList = Me.ListBox1.SelectedItems()
+        VE_LanbeLio.Ischecked = Me.CheckBox1.Checked
     End Sub
     Private Sub fromselect(sender As Object, e As EventArgs) Handles 从图中识取ToolStripMenuItem.Click
         ' Adding to a collection bound to ListBox1 selects that item in the list box, so stored
         ' layers appear highlighted.
         Dim mylist As New ListBox.SelectedObjectCollection(Me.ListBox1)
-        For Each obj In MapcadForm.makeLayerList
+        For Each obj In VE_LanbeLio.makeLayerList
             mylist.Add(obj)
         Next
-        MapcadForm.makeLayerList = mylist
+        VE_LanbeLio.makeLayerList = mylist
         Me.CheckBox1.Checked = True
     End Sub
     Private Sub selectall(sender As Object, e As EventArgs) Handles 全选ToolStripMenuItem1.Click
@@ -27,12 +27,12 @@ Public Class selectonlayer
         For i = 0 To Me.ListBox1.Items.Count - 1
             mylist.Add(Me.ListBox1.Items(i))
         Next
-        MapcadForm.makeLayerList = mylist
+        VE_LanbeLio.makeLayerList = mylist
         Me.CheckBox1.Checked = True
     End Sub
     Private Sub clearselect(sender As Object, e As EventArgs) Handles 清除选择ToolStripMenuItem1.Click
         Dim mylist As New ListBox.SelectedObjectCollection(Me.ListBox1)
-        MapcadForm.makeLayerList = mylist
+        VE_LanbeLio.makeLayerList = mylist
         Me.CheckBox1.Checked = False
     End Sub
 End Class

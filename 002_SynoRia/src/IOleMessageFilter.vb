@@ -1,0 +1,15 @@
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' COM's message filter interface: COM calls it on the thread that registered it while a call to
+''' another apartment is outstanding, rejected or met by an incoming call.
+''' </summary>
+<ComImport(), Guid("00000016-0000-0000-C000-000000000046"), InterfaceType(ComInterfaceType.InterfaceIsIUnknown)>
+Public Interface IOleMessageFilter
+    <PreserveSig()>
+    Function HandleInComingCall(ByVal dwCallType As Integer, ByVal hTaskCaller As IntPtr, ByVal dwTickCount As Integer, ByVal lpInterfaceInfo As IntPtr) As Integer
+    <PreserveSig()>
+    Function RetryRejectedCall(ByVal hTaskCallee As IntPtr, ByVal dwTickCount As Integer, ByVal dwRejectType As Integer) As Integer
+    <PreserveSig()>
+    Function MessagePending(ByVal hTaskCallee As IntPtr, ByVal dwTickCount As Integer, ByVal dwPendingType As Integer) As Integer
+End Interface

@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's forms as a user would: paints, clicks, and answers message boxes.
+''' </summary>
+Module Ui
+    ''' <summary>Writes an ASCII DXF file of the code and value pairs given one after the other.</summary>
+    Function WriteDxf(ParamArray pairs() As Object) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".dxf")
+        Dim text As New Text.StringBuilder()
+        For i = 0 To pairs.Length - 1 Step 2
+            text.AppendLine(pairs(i).ToString()).AppendLine(Convert.ToString(pairs(i + 1), Globalization.CultureInfo.InvariantCulture))
+        Next
+        File.WriteAllText(path, text.ToString())
+        Return path
+    End Function
+
+    ''' <summary>A DXF file with the given entities on layer 0.</summary>
+    Function WriteDrawing(ParamArray entities() As Object) As String
+        Dim pairs As New List(Of Object) From {0, "SECTION", 2, "TABLES", 0, "TABLE", 2, "LAYER", 0, "LAYER", 2, "0", 0, "LAYER", 2, "A",
+                                               0, "ENDTAB", 0, "TABLE", 2, "STYLE", 0, "STYLE", 2, "Standard", 0, "STYLE", 2, "Bold",
+                                               0, "ENDTAB", 0, "ENDSEC", 0, "SECTION", 2, "ENTITIES"}
+        pairs.AddRange(entities)
+        pairs.AddRange({0, "ENDSEC", 0, "EOF"})
+        Return WriteDxf(pairs.ToArray())
+    End Function
+
+    ''' <summary>The group codes of a text of the given colour.</summary>
+    Function Text(value As String, x As Double, y As Double, rgb As Integer) As Object()
+        Return {0, "MTEXT", 8, "0", 10, x, 20, y, 30, 0, 40, 10, 71, 1, 420, rgb, 1, value}
+    End Function
+
+    Sub CallProtected(control As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>What the control paints.</summary>
+    Function Paint(control As Control) As Bitmap
+        Dim bitmap As New Bitmap(control.ClientSize.Width, control.ClientSize.Height)
+        Using g As Graphics = Graphics.FromImage(bitmap)
+            CallProtected(control, "OnPaint", New PaintEventArgs(g, control.ClientRectangle))
+        End Using
+        Return bitmap
+    End Function
+
+    ''' <summary>The middle of the painted pixels that are mostly of the given colour, or Nothing.</summary>
+    Function Find(bitmap As Bitmap, colour As Color) As Point?
+        Dim sx, sy, n As Integer
+        For y = 0 To bitmap.Height - 1
+            For x = 0 To bitmap.Width - 1
+                Dim p As Color = bitmap.GetPixel(x, y)
+                If Math.Abs(CInt(p.R) - colour.R) < 60 AndAlso Math.Abs(CInt(p.G) - colour.G) < 60 AndAlso Math.Abs(CInt(p.B) - colour.B) < 60 Then
+                    sx += x : sy += y : n += 1
+                End If
+            Next
+        Next
+        If n = 0 Then Return Nothing
+        Return New Point(sx \ n, sy \ n)
+    End Function
+
+    Sub Click(control As Control, at As Point, Optional button As MouseButtons = MouseButtons.Left)
+        CallProtected(control, "OnMouseUp", New MouseEventArgs(button, 1, at.X, at.Y, 0))
+    End Sub
+
+    ''' <summary>Runs the steps one by one from the message loop, each on its own tick.</summary>
+    Function Later(ParamArray steps() As Action) As Timer
+        Dim queue As New Queue(Of Action)(steps)
+        Dim timer As New Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   If queue.Count = 0 Then timer.Stop() Else queue.Dequeue()()
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    ''' <summary>A step that closes the open form of that title (a message box), noting its text.</summary>
+    Function Answer(title As String, seen As List(Of String)) As Action
+        Return Sub()
+                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                       If f.Text = title Then
+                           seen.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                           f.Close()
+                       End If
+                   Next
+               End Sub
+    End Function
+End Module
