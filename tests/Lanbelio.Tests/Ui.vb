@@ -18,12 +18,14 @@ Module Ui
         Return path
     End Function
 
-    ''' <summary>A DXF file with the given entities on layer 0.</summary>
-    Function WriteDrawing(ParamArray entities() As Object) As String
+    ''' <summary>A DXF file with layers 0 and A, styles Standard and Bold, and the entities, each given by its pairs.</summary>
+    Function WriteDrawing(ParamArray entities()() As Object) As String
         Dim pairs As New List(Of Object) From {0, "SECTION", 2, "TABLES", 0, "TABLE", 2, "LAYER", 0, "LAYER", 2, "0", 0, "LAYER", 2, "A",
                                                0, "ENDTAB", 0, "TABLE", 2, "STYLE", 0, "STYLE", 2, "Standard", 0, "STYLE", 2, "Bold",
                                                0, "ENDTAB", 0, "ENDSEC", 0, "SECTION", 2, "ENTITIES"}
-        pairs.AddRange(entities)
+        For Each entity In entities
+            pairs.AddRange(entity)
+        Next
         pairs.AddRange({0, "ENDSEC", 0, "EOF"})
         Return WriteDxf(pairs.ToArray())
     End Function
@@ -65,26 +67,40 @@ Module Ui
         CallProtected(control, "OnMouseUp", New MouseEventArgs(button, 1, at.X, at.Y, 0))
     End Sub
 
-    ''' <summary>Runs the steps one by one from the message loop, each on its own tick.</summary>
-    Function Later(ParamArray steps() As Action) As Timer
-        Dim queue As New Queue(Of Action)(steps)
+    ''' <summary>Runs the steps one by one from the message loop, a step on each tick until it is done.</summary>
+    Function Later(ParamArray steps() As Func(Of Boolean)) As Timer
+        Dim queue As New Queue(Of Func(Of Boolean))(steps)
         Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   If queue.Count = 0 Then timer.Stop() Else queue.Dequeue()()
+                                   If queue.Count = 0 Then
+                                       timer.Dispose()
+                                   ElseIf queue.Peek()() Then
+                                       queue.Dequeue()
+                                   End If
                                End Sub
         timer.Start()
         Return timer
     End Function
 
-    ''' <summary>A step that closes the open form of that title (a message box), noting its text.</summary>
-    Function Answer(title As String, seen As List(Of String)) As Action
-        Return Sub()
-                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                       If f.Text = title Then
-                           seen.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                           f.Close()
+    ''' <summary>A step that clicks the control.</summary>
+    Function Clicking(control As Control, at As Point, Optional button As MouseButtons = MouseButtons.Left) As Func(Of Boolean)
+        Return Function()
+                   Click(control, at, button)
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A step, done once it has closed the message box of that caption; seen gets its message.</summary>
+    Function Answer(caption As String, seen As List(Of String)) As Func(Of Boolean)
+        Return Function()
+                   For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                       If box.Text = caption AndAlso box.GetType().Name = "MessageBoxForm" Then
+                           seen.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                           box.Close()
+                           Return True
                        End If
                    Next
-               End Sub
+                   Return False
+               End Function
     End Function
 End Module
