@@ -140,8 +140,9 @@ Public Class DxfView
         Dim found As DxfEntity = Nothing
         Dim foundArea As Single = Single.MaxValue
         For Each entity In m_model.ActiveLayout.Entities
-            Dim p1 As Point3D = toDC.Transform(entity.Bounds.Min)
-            Dim p2 As Point3D = toDC.Transform(entity.Bounds.Max)
+            Dim bounds As Bounds3D = entity.Bounds
+            Dim p1 As Point3D = toDC.Transform(bounds.Min)
+            Dim p2 As Point3D = toDC.Transform(bounds.Max)
             Dim box As RectangleF = RectangleF.FromLTRB(CSng(Math.Min(p1.X, p2.X)), CSng(Math.Min(p1.Y, p2.Y)), _
                 CSng(Math.Max(p1.X, p2.X)), CSng(Math.Max(p1.Y, p2.Y)))
             box.Inflate(3, 3)

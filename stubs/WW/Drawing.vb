@@ -36,8 +36,6 @@ Namespace WW.Cad.Drawing.GDI
 
         ''' <summary>The model that the view draws.</summary>
         Public Property Model As DxfModel
-        Public Property BackColor As Color = Color.White
-        Public Property HighlightColor As Color = Color.Orange
 
         Public Sub New(viewport As Rectangle)
             SetViewport(viewport)
@@ -74,12 +72,12 @@ Namespace WW.Cad.Drawing.GDI
             Get
                 Using bitmap As New Bitmap(System.Math.Max(1, viewport.Right), System.Math.Max(1, viewport.Bottom)),
                       g As Graphics = Graphics.FromImage(bitmap)
-                    g.Clear(BackColor)
+                    g.Clear(Color.White)
                     g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
                     If Model IsNot Nothing Then
                         Dim toDC As Matrix4D = ViewTransform.ToDC
                         For Each entity In Model.ActiveLayout.Entities
-                            Using pen As New Pen(If(entity.selected, HighlightColor, If(entity.Color.IsEmpty, Color.Black, entity.Color)))
+                            Using pen As New Pen(If(entity.selected, Color.Orange, If(entity.Color.IsEmpty, Color.Black, entity.Color)))
                                 entity.Draw(g, toDC, pen)
                             End Using
                         Next

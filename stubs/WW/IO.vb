@@ -7,6 +7,7 @@ Imports System.IO
 Imports System.Text
 Imports WW.Cad.Model
 Imports WW.Cad.Model.Entities
+Imports WW.Cad.Model.Tables
 Imports WW.Math
 
 Namespace WW.Cad.IO
@@ -63,10 +64,10 @@ Namespace WW.Cad.IO
                     Dim entity As DxfEntity = Nothing
                     Select Case g(0).Value
                         Case "LAYER"
-                            model.GetLayer(Text(g, 2)).Handle = HandleOf(g, 5)
+                            SetHandle(model, model.GetLayer(Text(g, 2)), g)
                         Case "STYLE"
                             Dim style = model.GetTextStyle(Text(g, 2))
-                            style.Handle = HandleOf(g, 5)
+                            SetHandle(model, style, g)
                             style.FontFileName = If(Text(g, 3), style.FontFileName)
                         Case "LINE"
                             entity = New Line() With {.Start = PointOf(g, 10), .End = PointOf(g, 11)}
@@ -176,25 +177,8 @@ Namespace WW.Cad.IO
             Pair(1, "AC1014")
             Pair(0, "ENDSEC")
             Section("TABLES")
-            Pair(0, "TABLE")
-            Pair(2, "LAYER")
-            For Each layer In model.Layers
-                Pair(0, "LAYER")
-                Handle(5, layer.Handle)
-                Pair(2, layer.Name)
-                Pair(70, 0)
-            Next
-            Pair(0, "ENDTAB")
-            Pair(0, "TABLE")
-            Pair(2, "STYLE")
-            For Each style In model.TextStyles
-                Pair(0, "STYLE")
-                Handle(5, style.Handle)
-                Pair(2, style.Name)
-                Pair(70, 0)
-                Pair(3, style.FontFileName)
-            Next
-            Pair(0, "ENDTAB")
+            Table("LAYER", model.Layers)
+            Table("STYLE", model.TextStyles)
             Pair(0, "ENDSEC")
             Section("ENTITIES")
             For Each entity In model.ActiveLayout.Entities
@@ -215,6 +199,19 @@ Namespace WW.Cad.IO
             Next
             Pair(0, "ENDSEC")
             Pair(0, "EOF")
+        End Sub
+
+        Private Sub Table(name As String, records As IEnumerable(Of DxfTableRecord))
+            Pair(0, "TABLE")
+            Pair(2, name)
+            For Each record In records
+                Pair(0, name)
+                Handle(5, record.Handle)
+                Pair(2, record.Name)
+                Pair(70, 0)
+                If TypeOf record Is DxfTextStyle Then Pair(3, DirectCast(record, DxfTextStyle).FontFileName)
+            Next
+            Pair(0, "ENDTAB")
         End Sub
 
         Private Sub WriteEntity(entity As DxfEntity)

@@ -29,7 +29,7 @@ Namespace WW.Math
     Public Class Bounds3D
         Public Property Min As Point3D
         Public Property Max As Point3D
-        Public Property Initialized As Boolean
+        Friend Property Initialized As Boolean
 
         Public Sub Update(p As Point3D)
             If Not Initialized Then

@@ -122,7 +122,7 @@ Namespace WW.Cad.Model
         End Sub
 
         ''' <summary>The layer of that name, added to the table when it is missing.</summary>
-        Public Function GetLayer(name As String) As DxfLayer
+        Friend Function GetLayer(name As String) As DxfLayer
             Dim layer As DxfLayer = Layers.Find(Function(l) String.Equals(l.Name, name, StringComparison.OrdinalIgnoreCase))
             If layer Is Nothing Then
                 layer = New DxfLayer(name)
@@ -133,7 +133,7 @@ Namespace WW.Cad.Model
         End Function
 
         ''' <summary>The text style of that name, added to the table when it is missing.</summary>
-        Public Function GetTextStyle(name As String) As DxfTextStyle
+        Friend Function GetTextStyle(name As String) As DxfTextStyle
             Dim i As Integer = TextStyles.IndexOf(name)
             If i >= 0 Then Return TextStyles(i)
             Dim style As New DxfTextStyle(name)
@@ -155,12 +155,13 @@ End Namespace
 
 Namespace WW.Cad.Model.Tables
 
-    Public Class DxfLayer
+    ''' <summary>A named record of a table.</summary>
+    Public MustInherit Class DxfTableRecord
         Inherits DxfHandledObject
 
         Public Property Name As String
 
-        Public Sub New(name As String)
+        Protected Sub New(name As String)
             Me.Name = name
         End Sub
 
@@ -169,19 +170,22 @@ Namespace WW.Cad.Model.Tables
         End Function
     End Class
 
-    Public Class DxfTextStyle
-        Inherits DxfHandledObject
+    Public Class DxfLayer
+        Inherits DxfTableRecord
 
-        Public Property Name As String
+        Public Sub New(name As String)
+            MyBase.New(name)
+        End Sub
+    End Class
+
+    Public Class DxfTextStyle
+        Inherits DxfTableRecord
+
         Public Property FontFileName As String = "txt"
 
         Public Sub New(name As String)
-            Me.Name = name
+            MyBase.New(name)
         End Sub
-
-        Public Overrides Function ToString() As String
-            Return Name
-        End Function
     End Class
 
 End Namespace
