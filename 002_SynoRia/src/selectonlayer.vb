@@ -31,6 +31,7 @@ Public Class selectonlayer
         Me.CheckBox1.Checked = True
     End Sub
     Private Sub clearselect(sender As Object, e As EventArgs) Handles 清除选择ToolStripMenuItem1.Click
+        Me.ListBox1.ClearSelected()
         Dim mylist As New ListBox.SelectedObjectCollection(Me.ListBox1)
         VE_LanbeLio.makeLayerList = mylist
         Me.CheckBox1.Checked = False

@@ -44,13 +44,11 @@ Public Class ProgramTests
             Assert.Equal(11, first.ListBox1.SelectedItems.Count)
             Assert.Equal(11, main.makeLayerList.Count)
             Assert.True(first.CheckBox1.Checked)
-        End Using
-        Using dialog As New selectonlayer()
-            dialog.Show()
-            dialog.CheckBox1.Checked = True
-            dialog.清除选择ToolStripMenuItem1.PerformClick()
-            Assert.Equal(0, main.makeLayerList.Count)
-            Assert.False(dialog.CheckBox1.Checked)
+
+            first.清除选择ToolStripMenuItem1.PerformClick()
+            Assert.Empty(first.ListBox1.SelectedItems)
+            Assert.Empty(main.makeLayerList)
+            Assert.False(first.CheckBox1.Checked)
         End Using
     End Sub
 
