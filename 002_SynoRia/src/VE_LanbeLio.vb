@@ -86,7 +86,7 @@ Public Class VE_LanbeLio
         Get
 
             Dim cp As CreateParams = MyBase.CreateParams
-            cp.ExStyle = cp.ExStyle Or Not WS_CAPTION
+            cp.Style = cp.Style And Not WS_CAPTION
             Return cp
 
         End Get

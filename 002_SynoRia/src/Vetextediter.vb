@@ -71,7 +71,7 @@ Public Class Vetextediter
             this.SuspendUpdate()
             Dim textstyle = getora.Parent.TextStyles.IndexOf(Me.ComboBox4.Text)
 
-            this.TextStyle = Nothing
+            this.TextStyle = If(textstyle < 0, Nothing, getora.Parent.TextStyles(textstyle))
             ' Alignment is left untouched while SkinButton19 shows exactly this text.
             If SkinButton19.Text <> "文字对齐：下+中" Then
                 ' The Try keeps a failed parse from skipping ResumeAndUpdate, so the SuspendUpdate

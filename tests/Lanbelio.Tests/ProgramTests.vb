@@ -1,3 +1,4 @@
+﻿Imports System.Reflection
 Imports SynoRia
 Imports WW.Cad.Model.Entities
 
@@ -52,11 +53,13 @@ Public Class ProgramTests
         End Using
     End Sub
 
-    ' J9: the window records the clicked drawing, clears the control key flag and closes in Normal state.
+    ' J9: the window has no caption, records the clicked drawing, clears the control key flag and closes in Normal state.
     <Fact>
     Public Sub WindowRecordsTheDrawingAndClosesNormal()
         Dim window As New VE_LanbeLio()
         window.Show()
+        Dim params As CreateParams = GetType(Form).GetProperty("CreateParams", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(window)
+        Assert.Equal((0L, 0), (params.Style And VE_LanbeLio.WS_CAPTION, params.ExStyle And &HFF))
         window.setnowdwg(New Button() With {.Name = "plan.dwg"}, EventArgs.Empty)
         Assert.Equal("plan.dwg", window.nowclickdwgnm)
         MdlGlobalVariable.iscontrolkeydown = True

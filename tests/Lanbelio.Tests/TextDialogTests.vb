@@ -1,4 +1,4 @@
-Imports SynoRia
+﻿Imports SynoRia
 Imports WW.Cad.Model.Entities
 
 Public Class TextDialogTests
@@ -34,7 +34,7 @@ Public Class TextDialogTests
         End Using
     End Sub
 
-    ' J6: "设置选中" clears the picked text's style and aligns it; a pair that names no alignment is refused.
+    ' J6: "设置选中" gives the picked text the chosen style and aligns it; a pair that names no alignment is refused.
     <Fact>
     Public Sub SetSelectedAlignsThePickedText()
         MyFunction.OpenDrawing(Nothing, WriteDrawing({0, "MTEXT", 8, "A", 10, 0, 20, 0, 30, 0, 40, 10, 7, "Bold", 1, "Room"}))
@@ -43,8 +43,9 @@ Public Class TextDialogTests
             editor.Show()
             editor.ComboBox2.Text = "下"
             editor.ComboBox3.Text = "右"
+            editor.ComboBox4.Text = "Standard"
             editor.Button3.PerformClick()
-            Assert.Null(room.TextStyle)
+            Assert.Equal("Standard", room.TextStyle.Name)
             Assert.Equal(AttachmentPoint.下右, room.AttachmentPoint)
 
             editor.ComboBox3.Text = "下"
