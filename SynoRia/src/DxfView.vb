@@ -67,7 +67,7 @@ Public Class DxfView
                 ' corners, and 3 is their count; GDI+ infers the fourth corner. The source
                 ' rectangle is the whole client area, so the bitmap is drawn 1:1 at 0,0.
                 Gdip.GdipDrawImagePointsRect(.GetHdc(), m_graphics.BitmapHandle, destination, 3, _
-                    ClientRectangle.Left, ClientRectangle.Top, ClientRectangle.Width, ClientRectangle.Height, 2, Nothing, False _
+                    ClientRectangle.Left, ClientRectangle.Top, ClientRectangle.Width, ClientRectangle.Height, GraphicsUnit.Pixel, Nothing, False _
                     , 0, 0)
                 ' Must follow GetHdc in the same paint pass; while the HDC is held, the Graphics
                 ' object cannot be drawn to.
@@ -156,26 +156,26 @@ Public Class DxfView
 
     Protected Sub DrawReversibleRectangle(p1 As Point, p2 As Point)
         ' Convert the points to screen coordinates.
-        Dim _ControlToScreen As Point = PointToScreen(p1)
-        Dim _ControlToScreen2 As Point = PointToScreen(p2)
+        Dim screenP1 As Point = PointToScreen(p1)
+        Dim screenP2 As Point = PointToScreen(p2)
 
         ' Normalize the rectangle.
         Dim rc As Rectangle
         ' Example: p1 at screen (50,10) and p2 at (20,40) give X=20 and Width=30 here, and Y=10
         ' and Height=30 below.
-        If _ControlToScreen.X < _ControlToScreen2.X Then
-            rc.X = _ControlToScreen.X
-            rc.Width = _ControlToScreen2.X - _ControlToScreen.X
+        If screenP1.X < screenP2.X Then
+            rc.X = screenP1.X
+            rc.Width = screenP2.X - screenP1.X
         Else
-            rc.X = _ControlToScreen2.X
-            rc.Width = _ControlToScreen.X - _ControlToScreen2.X
+            rc.X = screenP2.X
+            rc.Width = screenP1.X - screenP2.X
         End If
-        If _ControlToScreen.Y < _ControlToScreen2.Y Then
-            rc.Y = _ControlToScreen.Y
-            rc.Height = _ControlToScreen2.Y - _ControlToScreen.Y
+        If screenP1.Y < screenP2.Y Then
+            rc.Y = screenP1.Y
+            rc.Height = screenP2.Y - screenP1.Y
         Else
-            rc.Y = _ControlToScreen2.Y
-            rc.Height = _ControlToScreen.Y - _ControlToScreen2.Y
+            rc.Y = screenP2.Y
+            rc.Height = screenP1.Y - screenP2.Y
         End If
     End Sub
 

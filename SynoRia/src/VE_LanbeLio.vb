@@ -58,18 +58,18 @@ Public Class VE_LanbeLio
         Bottom = 7
         BottomLeft = 8
     End Enum
-    Private Declare Function SetParent Lib "user32" Alias "SetParent" (ByVal p0 As Integer, ByVal p1 As IntPtr) As Integer
-    Private Declare Function GetParent Lib "user32" Alias "GetParent" (ByVal p0 As Integer) As Integer
-    Private Declare Function GetWindowRect Lib "user32" Alias "GetWindowRect" (ByVal p0 As Integer, ByRef p1 As RECT) As Integer
-    Private Declare Function SetWindowPos Lib "user32" Alias "SetWindowPos" (ByVal p0 As Integer, ByVal p1 As Integer, ByVal p2 As Integer, ByVal p3 As Integer, ByVal p4 As Integer, ByVal p5 As Integer, ByVal p6 As Integer) As Integer
+    Private Declare Function SetParent Lib "user32" Alias "SetParent" (ByVal hWndChild As Integer, ByVal hWndNewParent As IntPtr) As Integer
+    Private Declare Function GetParent Lib "user32" Alias "GetParent" (ByVal hWnd As Integer) As Integer
+    Private Declare Function GetWindowRect Lib "user32" Alias "GetWindowRect" (ByVal hWnd As Integer, ByRef lpRect As RECT) As Integer
+    Private Declare Function SetWindowPos Lib "user32" Alias "SetWindowPos" (ByVal hWnd As Integer, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As Integer) As Integer
     <DllImport("user32.dll", EntryPoint:="ReleaseCapture")>
     Public Shared Function ReleaseCapture() As Boolean
     End Function
     <DllImport("user32.dll", EntryPoint:="SendMessage")>
     Public Shared Function SendMessage(ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     End Function
-    Private Declare Function LoadImage Lib "user32" Alias "LoadImageA" (ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As Integer, ByVal p3 As Integer, ByVal p4 As Integer, ByVal p5 As Integer) As Integer
-    Private Declare Function SendMessageA Lib "user32" (ByVal p0 As Integer, ByVal p1 As Integer, ByVal p2 As Integer, ByVal p3 As Object) As Integer
+    Private Declare Function LoadImage Lib "user32" Alias "LoadImageA" (ByVal hInst As Integer, ByVal lpszName As String, ByVal uType As Integer, ByVal cxDesired As Integer, ByVal cyDesired As Integer, ByVal fuLoad As Integer) As Integer
+    Private Declare Function SendMessageA Lib "user32" (ByVal hWnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Object) As Integer
     Public Const GWL_STYLE As Integer = -16
     Public Const WS_CAPTION As Long = &HC0000L
     Public checkactive As Boolean
@@ -114,7 +114,7 @@ Public Class VE_LanbeLio
 
 
     End Function
-    Private Sub Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VE_LanbeLio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
     Public Function _DAcadDocumentEvents_BeginCloseEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)

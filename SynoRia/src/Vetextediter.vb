@@ -67,11 +67,11 @@ Public Class Vetextediter
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If TypeOf (pickObj) Is MText Then
             '复杂内文
-            Dim this = pickObj
-            this.SuspendUpdate()
+            Dim picked = pickObj
+            picked.SuspendUpdate()
             Dim textstyle = getora.Parent.TextStyles.IndexOf(Me.ComboBox4.Text)
 
-            this.TextStyle = If(textstyle < 0, Nothing, getora.Parent.TextStyles(textstyle))
+            picked.TextStyle = If(textstyle < 0, Nothing, getora.Parent.TextStyles(textstyle))
             ' Alignment is left untouched while SkinButton19 shows exactly this text.
             If SkinButton19.Text <> "文字对齐：下+中" Then
                 ' The Try keeps a failed parse from skipping ResumeAndUpdate, so the SuspendUpdate
@@ -80,12 +80,12 @@ Public Class Vetextediter
                     ' The two combo texts are joined and parsed as an enum member name of
                     ' AttachmentPoint's own type; a name with no matching member lands in the
                     ' Catch, which shows the message and leaves the attachment point as it was.
-                    this.AttachmentPoint = [Enum].Parse(this.AttachmentPoint.GetType(), ComboBox2.Text & ComboBox3.Text)
+                    picked.AttachmentPoint = [Enum].Parse(picked.AttachmentPoint.GetType(), ComboBox2.Text & ComboBox3.Text)
                 Catch
                     MessageBox.Show("命令被取消")
                 End Try
             End If
-            this.ResumeAndUpdate()
+            picked.ResumeAndUpdate()
         Else
             Me.selectsss(sender, e)
             ' Shows the dialog again once picking is done.
@@ -131,36 +131,36 @@ Public Class Vetextediter
         End Try
         ' Nothing was picked, so no entity is changed.
         If addList.Count < 1 And minusList.Count < 1 Then Exit Sub
-        Dim pickobj3 As Object
+        Dim source As Object
         ' Properties come from Global1.copyentity when set, otherwise from this dialog's pickObj.
         If Global1.copyentity IsNot Nothing Then
-            pickobj3 = Global1.copyentity
+            source = Global1.copyentity
         Else
-            pickobj3 = pickObj
+            source = pickObj
         End If
-        Dim metitle9 As String
-        If pickobj3 Is Nothing Then Exit Sub
-        If TypeOf (pickobj3) Is MText Then
-            metitle9 = "单行文字"
+        Dim sourceTitle As String
+        If source Is Nothing Then Exit Sub
+        If TypeOf (source) Is MText Then
+            sourceTitle = "单行文字"
         Else
-            metitle9 = "内文单行"
+            sourceTitle = "内文单行"
         End If
         For Each vv In addList
             ' When the source layer is missing from getora.Layers, the target's own layer is added
             ' and kept instead of being replaced.
-            If getora.Layers.Contains(pickobj3.Layer) = False Then
+            If getora.Layers.Contains(source.Layer) = False Then
                 getora.Layers.Add(vv.layer)
             Else
-                vv.layer = pickobj3.Layer
+                vv.layer = source.Layer
             End If
-            vv.LineWeight = pickobj3.LineWeight
-            vv.Color = pickobj3.Color
-            vv.TextStyle = pickobj3.TextStyle
+            vv.LineWeight = source.LineWeight
+            vv.Color = source.Color
+            vv.TextStyle = source.TextStyle
             ' Height, rotation and attachment point are copied only from an MText source.
-            If TypeOf (pickobj3) Is MText Then
-                vv.Height = pickobj3.Height
-                vv.Rotation = pickobj3.Rotation
-                vv.AttachmentPoint = pickobj3.AttachmentPoint
+            If TypeOf (source) Is MText Then
+                vv.Height = source.Height
+                vv.Rotation = source.Rotation
+                vv.AttachmentPoint = source.AttachmentPoint
             End If
             Getcad.Update()
         Next

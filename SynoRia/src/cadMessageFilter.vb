@@ -26,8 +26,8 @@ Public Class cadMessageFilter
     'The Runtime imports allows us to obtain access to the COM classes in the  
     'operating system. 
     <DllImport("Ole32.dll")> _
-      Private Shared Function CoRegisterMessageFilter(ByVal p0 As IOleMessageFilter, _
-      ByRef p1 As IOleMessageFilter) As Integer
+      Private Shared Function CoRegisterMessageFilter(ByVal newFilter As IOleMessageFilter, _
+      ByRef oldFilter As IOleMessageFilter) As Integer
     End Function
 
     'this function registers the interface and enables this applicatoin to 

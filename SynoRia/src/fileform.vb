@@ -137,18 +137,18 @@ Partial Public Class fileform
     ''' BringWindowToTop returns nonzero on success. It takes a 32-bit handle like the other
     ''' declarations in this region.
     ''' </summary>
-    Private Declare Function BringWindowToTop Lib "user32" (ByVal p0 As System.Int32) As Int32
+    Private Declare Function BringWindowToTop Lib "user32" (ByVal hWnd As System.Int32) As Int32
     ''' <summary>
     ''' SetParent takes the child handle first and the new parent handle second. It returns the
     ''' previous parent handle, or 0 on failure. Handles are declared as Int32 here, so IntPtr
     ''' handles must be narrowed before the call.
     ''' </summary>
-    Private Declare Function SetParent Lib "user32" (ByVal p0 As System.Int32, ByVal p1 As System.Int32) As Int32
+    Private Declare Function SetParent Lib "user32" (ByVal hWndChild As System.Int32, ByVal hWndNewParent As System.Int32) As Int32
     ''' <summary>
     ''' GetParent returns 0 both when the window has no parent and when the call fails, so 0 cannot
     ''' tell these cases apart.
     ''' </summary>
-    Private Declare Function GetParent Lib "user32" (ByVal p0 As System.Int32) As Int32
+    Private Declare Function GetParent Lib "user32" (ByVal hWnd As System.Int32) As Int32
 #End Region
 
     ''' <summary>

@@ -3,7 +3,7 @@ Public Class LanbelioStart
         Me.Close()
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub LanbelioStart_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         If ProcessOnN("Lanbelioapp") > 0 Then
             KillProcess("Lanbelioapp")
         End If
