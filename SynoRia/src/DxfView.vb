@@ -214,7 +214,7 @@ Public Class DxfView
             Using reader As DxfReader = New DxfReader(filename)
                 'Note that the model is shared with the view. Thereby changes in the model will 
                 'automatically be visible in the view.
-                m_model = DirectCast(DxfModel.Load(reader), DxfModel)
+                m_model = DxfModel.Load(reader)
                 ' The GDI view is sized to the client area at load time; later size changes reach
                 ' it through OnResize.
                 m_graphics = New GDIGraphics3D(ClientRectangle)

@@ -8,9 +8,9 @@ Public Class LanbelioStart
             KillProcess("Lanbelioapp")
         End If
 
-        ' Style 1 shows the window with focus; the path uses the helper's folder, so both
+        ' NormalFocus shows the window with focus; the path uses the helper's folder, so both
         ' executables must sit together.
-        Shell(System.Windows.Forms.Application.StartupPath & "\Lanbelioapp.exe", 1)
+        Shell(System.Windows.Forms.Application.StartupPath & "\Lanbelioapp.exe", AppWinStyle.NormalFocus)
         ' Closing the main form ends the helper.
         Me.Close()
     End Sub
