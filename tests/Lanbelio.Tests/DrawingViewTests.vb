@@ -5,7 +5,7 @@ Imports WW.Cad.Model
 Imports WW.Cad.Model.Entities
 
 Public Class DrawingViewTests
-    ' J4: a DXF file opens fitted and painted, and a click on its text raises EntitySelected with it.
+    ' A DXF file opens fitted and painted, and a click on its text raises EntitySelected with it.
     <Fact>
     Public Sub OpensPaintsAndSelectsTheClickedText()
         Dim file As String = WriteDrawing({0, "LINE", 8, "0", 10, 0, 20, 0, 30, 0, 11, 100, 21, 0, 31, 0}, Text("Room", 20, 60, &HFF0000))
@@ -26,7 +26,7 @@ Public Class DrawingViewTests
         End Using
     End Sub
 
-    ' J4: a file that is not DXF shows "Cannot Read Image" and leaves the open drawing as it was.
+    ' A file that is not DXF shows "Cannot Read Image" and leaves the open drawing as it was.
     <Fact>
     Public Sub AFileThatIsNotDxfIsRefused()
         Dim notDxf As String = Path.GetTempFileName()
@@ -43,7 +43,7 @@ Public Class DrawingViewTests
         End Using
     End Sub
 
-    ' J5: the test image drawing is written two folders up and reads back as its one image.
+    ' The test image drawing is written two folders up and reads back as its one image.
     <Fact>
     Public Sub CreatesTheModelWithAnImage()
         Dim root As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))

@@ -15,7 +15,7 @@ Public Class InteropTests
         Return current
     End Function
 
-    ' J10: Register installs the filter of the calling thread and Revoke removes it.
+    ' Register installs the filter of the calling thread and Revoke removes it.
     <Fact>
     Public Sub RegisterInstallsAndRevokeRemovesTheThreadsFilter()
         MessageFilter.Register()
@@ -29,7 +29,7 @@ Public Class InteropTests
         Assert.Null(CurrentFilter())
     End Sub
 
-    ' J10: retry-later retries, any other rejection cancels, a pending message waits, a call is handled.
+    ' Retry-later retries, any other rejection cancels, a pending message waits, a call is handled.
     <Fact>
     Public Sub FiltersRetryCancelWaitAndHandle()
         For Each pair In {(DirectCast(New MessageFilter(), IOleMessageFilter), 99), (New cadMessageFilter(), 10)}
@@ -41,7 +41,7 @@ Public Class InteropTests
         Next
     End Sub
 
-    ' J11: a raw window handle serves as a dialog's owner.
+    ' A raw window handle serves as a dialog's owner.
     <Fact>
     Public Sub WrappedHandleOwnsTheDialog()
         Using owner As New Form(), dialog As New Form()

@@ -3,7 +3,7 @@ Imports System.IO
 Imports ralneto
 
 Public Class LauncherTests
-    ' J1: a running Lanbelioapp is counted whatever the case and with or without ".exe", and killed.
+    ' A running Lanbelioapp is counted whatever the case and with or without ".exe", and killed.
     <Fact>
     Public Sub CountsAndKillsARunningLanbelioapp()
         Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
@@ -19,7 +19,7 @@ Public Class LauncherTests
         End Using
     End Sub
 
-    ' J1: the splash starts Lanbelioapp.exe from the program's folder and closes.
+    ' The splash starts Lanbelioapp.exe from the program's folder and closes.
     <Fact>
     Public Sub LoadStartsLanbelioappBesideIt()
         Dim program As String = Path.Combine(Application.StartupPath, "Lanbelioapp.exe")
@@ -41,7 +41,7 @@ Public Class LauncherTests
         End Try
     End Sub
 
-    ' J2: a double click closes the splash.
+    ' A double click closes the splash.
     <Fact>
     Public Sub DoubleClickClosesTheSplash()
         Dim splash As New LanbelioStart()

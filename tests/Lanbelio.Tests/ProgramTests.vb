@@ -3,7 +3,7 @@ Imports SynoRia
 Imports WW.Cad.Model.Entities
 
 Public Class ProgramTests
-    ' J3: the start shows the Lanbelio window and the DXF file named on its command line.
+    ' The start shows the Lanbelio window and the DXF file named on its command line.
     <Fact>
     Public Sub StartShowsTheWindowAndTheDrawingOnTheCommandLine()
         Dim file As String = WriteDrawing(Text("Room", 0, 0, &HFF0000))
@@ -23,7 +23,7 @@ Public Class ProgramTests
         Assert.Equal("Room", DirectCast(Assert.Single(MyFunction.Getcad.Document.ActiveLayout.Entities), MText).Text)
     End Sub
 
-    ' J8: each command of the layer dialog leaves its choice and tick in the main form.
+    ' Each command of the layer dialog leaves its choice and tick in the main form.
     <Fact>
     Public Sub LayerDialogStoresItsChoiceInTheMainForm()
         Dim main As VE_LanbeLio = Global.SynoRia.My.MyProject.Forms.VE_LanbeLio
@@ -53,7 +53,7 @@ Public Class ProgramTests
         End Using
     End Sub
 
-    ' J9: the window has no caption, records the clicked drawing, clears the control key flag and closes in Normal state.
+    ' The window has no caption, records the clicked drawing, clears the control key flag and closes in Normal state.
     <Fact>
     Public Sub WindowRecordsTheDrawingAndClosesNormal()
         Dim window As New VE_LanbeLio()

@@ -2,7 +2,7 @@
 Imports WW.Cad.Model.Entities
 
 Public Class TextDialogTests
-    ' J6: each colour choice shows its colour and code; the choices without a code keep the last one.
+    ' Each colour choice shows its colour and code; the choices without a code keep the last one.
     <Fact>
     Public Sub ColourChoicesShowTheirColourAndCode()
         Using editor As New Vetextediter()
@@ -16,7 +16,7 @@ Public Class TextDialogTests
         End Using
     End Sub
 
-    ' J6: a vertical choice resets the horizontal one; getswf names only two titles.
+    ' A vertical choice resets the horizontal one; getswf names only two titles.
     <Fact>
     Public Sub VerticalChoiceResetsHorizontalAndTitlesName()
         Using editor As New Vetextediter()
@@ -34,7 +34,7 @@ Public Class TextDialogTests
         End Using
     End Sub
 
-    ' J6: "设置选中" gives the picked text the chosen style and aligns it; a pair that names no alignment is refused.
+    ' "设置选中" gives the picked text the chosen style and aligns it; a pair that names no alignment is refused.
     <Fact>
     Public Sub SetSelectedAlignsThePickedText()
         MyFunction.OpenDrawing(Nothing, WriteDrawing({0, "MTEXT", 8, "A", 10, 0, 20, 0, 30, 0, 40, 10, 7, "Bold", 1, "Room"}))
@@ -58,7 +58,7 @@ Public Class TextDialogTests
         MyFunction.Getcad.Close()
     End Sub
 
-    ' J7: the texts picked in the view take the source's properties, and the selection is cleared;
+    ' The texts picked in the view take the source's properties, and the selection is cleared;
     ' with no source, picking changes nothing.
     <Fact>
     Public Sub SetAllCopiesTheSourceToThePickedTexts()
