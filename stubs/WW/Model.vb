@@ -53,8 +53,9 @@ Namespace WW.Cad.Model
         End Sub
     End Class
 
-    Public Class DxfTextStyleCollection
-        Inherits List(Of DxfTextStyle)
+    ''' <summary>A table of named records, such as the layers or the text styles.</summary>
+    Public Class DxfTableRecordCollection(Of T As DxfTableRecord)
+        Inherits List(Of T)
 
         Public Overloads Function IndexOf(name As String) As Integer
             Return FindIndex(Function(s) String.Equals(s.Name, name, StringComparison.OrdinalIgnoreCase))
@@ -64,8 +65,8 @@ Namespace WW.Cad.Model
     Public Class DxfModel
         Private nextHandle As ULong = 1
 
-        Public ReadOnly Property Layers As New List(Of DxfLayer)
-        Public ReadOnly Property TextStyles As New DxfTextStyleCollection
+        Public ReadOnly Property Layers As New DxfTableRecordCollection(Of DxfLayer)
+        Public ReadOnly Property TextStyles As New DxfTableRecordCollection(Of DxfTextStyle)
         Public ReadOnly Property Objects As New List(Of DxfObject)
         Public ReadOnly Property ActiveLayout As DxfLayout
 
@@ -123,23 +124,21 @@ Namespace WW.Cad.Model
 
         ''' <summary>The layer of that name, added to the table when it is missing.</summary>
         Friend Function GetLayer(name As String) As DxfLayer
-            Dim layer As DxfLayer = Layers.Find(Function(l) String.Equals(l.Name, name, StringComparison.OrdinalIgnoreCase))
-            If layer Is Nothing Then
-                layer = New DxfLayer(name)
-                Layers.Add(layer)
-                AssignHandle(layer)
-            End If
-            Return layer
+            Return GetRecord(Layers, name, Function(n) New DxfLayer(n))
         End Function
 
         ''' <summary>The text style of that name, added to the table when it is missing.</summary>
         Friend Function GetTextStyle(name As String) As DxfTextStyle
-            Dim i As Integer = TextStyles.IndexOf(name)
-            If i >= 0 Then Return TextStyles(i)
-            Dim style As New DxfTextStyle(name)
-            TextStyles.Add(style)
-            AssignHandle(style)
-            Return style
+            Return GetRecord(TextStyles, name, Function(n) New DxfTextStyle(n))
+        End Function
+
+        Private Function GetRecord(Of T As DxfTableRecord)(table As DxfTableRecordCollection(Of T), name As String, create As Func(Of String, T)) As T
+            Dim i As Integer = table.IndexOf(name)
+            If i >= 0 Then Return table(i)
+            Dim record As T = create(name)
+            table.Add(record)
+            AssignHandle(record)
+            Return record
         End Function
 
         Public Shared Function Load(reader As DxfReader) As DxfModel
